@@ -98,7 +98,7 @@ namespace Card
             if (Convert.ToInt16(tbxTotal.Text) > 1)
             {
                 point5.X = 0;	// 每次新資料從X=0重新寫入
-                point5.Y = Convert.ToSingle(100 - (wCard1Buf1[0 + 200] / (4096 / 100.0))); // 0-5V Card 1 Ch0 Scanning data
+                point5.Y = Convert.ToSingle(100 - (wCard1Buf1[0 + 100] / (4096 / 100.0))); // 0-5V Card 1 Ch0 Scanning data
             }
             g.DrawLine(Pens.DarkBlue, 0, 50, 400, 50);	//horizontal center line
 

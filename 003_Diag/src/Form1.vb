@@ -206,10 +206,10 @@ Public Class Form1
         cy1.Clear(pbGB.BackColor)
 
         px1.X = 0.0
-        px1.Y = 100.0F - ((fBufferC0(0) + 5.0F) * 100.0F / 10.0F)
+        px1.Y = 100.0F - ((fBufferC0(0) + 10.0F) * 100.0F / 20.0F)
 
         py1.X = 0.0
-        py1.Y = 100 - ((fBufferC1(0) + 5.0F) * 100.0F / 10.0F)
+        py1.Y = 100 - ((fBufferC1(0) + 10.0F) * 100.0F / 20.0F)
 
 
         ' 400 px / 100 samples = 4 px per sample.
