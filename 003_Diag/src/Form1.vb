@@ -57,7 +57,7 @@ Public Class Form1
         tbrDa0.Maximum = 10
         tbrDa1.Maximum = tbrDa0.Maximum
 
-        tscActive.SelectedIndex = 0
+        If wTotalBoard > 0 Then tscActive.SelectedIndex = 0
         For i = 0 To 31
             cbxSelCh1.Items.Add(i)
             cbxSelCh2.Items.Add(i)
