@@ -1,0 +1,48 @@
+using System.Drawing;
+using System.Windows.Forms;
+using Xunit;
+
+public class CardTests
+{
+    // How many rows of the plot hold a pixel of the colour.
+    static int Rows(Bitmap plot, Color colour)
+    {
+        int rows = 0;
+        for (int y = 0; y < plot.Height; y++)
+            for (int x = 0; x < plot.Width; x++)
+                if (plot.GetPixel(x, y).ToArgb() == colour.ToArgb())
+                {
+                    rows++;
+                    break;
+                }
+        return rows;
+    }
+
+    [Theory]
+    [InlineData(3, 0, "Blue", "Red")]
+    [InlineData(0, 3, "Red", "Blue")]
+    public void TwoBoardsScanAndDrawUntilStopWithTheLegendInChannelOrder(int first, int second, string firstLegend, string secondLegend)
+    {
+        using (var form = Ui.Open<Card.Form1>("P1202_BOARDS", 2))
+        {
+            var active = Ui.Find<Button>(form, "btnActive");
+            Ui.Find<ComboBox>(form, "cbxScanCH1").SelectedIndex = first;
+            Ui.Find<ComboBox>(form, "cbxScanCH2").SelectedIndex = second;
+            Ui.Find<NumericUpDown>(form, "nudActive1").Value = 1;
+            Ui.Find<ComboBox>(form, "cbxScanCH3").SelectedIndex = 5;
+            Bitmap plot = null;
+            Ui.Later(() => { plot = Ui.Screenshot(Ui.Find<PictureBox>(form, "pbGB")); active.PerformClick(); }, 500);
+            active.PerformClick();
+
+            Assert.Equal("Active", active.Text);
+            Assert.Equal(Color.FromName(firstLegend), Ui.Find<Label>(form, "Label4").ForeColor);
+            Assert.Equal(Color.FromName(secondLegend), Ui.Find<Label>(form, "Label5").ForeColor);
+            // The lower channel draws red: channel 0, wired to D/A 0 at 0 V, is the centre line.
+            // Channel 3 draws blue and board 1's channel 5 black: 4 V sines, codes 409..3685,
+            // rows 10 to 90 of the 100-row plot.
+            Assert.InRange(Rows(plot, Color.Red), 1, 2);
+            Assert.InRange(Rows(plot, Color.Blue), 78, 82);
+            Assert.InRange(Rows(plot, Color.Black), 78, 82);
+        }
+    }
+}

@@ -1,0 +1,27 @@
+using System.Windows.Forms;
+using Xunit;
+
+public class MFun2Tests
+{
+    // The output pattern, 320 codes in runs of 64: down from 2048 in steps of 16, up from 1024,
+    // then 2048, 1536 and 2048.
+    static int Pattern(int i)
+    {
+        i %= 320;
+        return i < 64 ? 2048 - 16 * i : i < 128 ? 2048 - 16 * (128 - i) : i >= 192 && i < 256 ? 1536 : 2048;
+    }
+
+    [Fact]
+    public void ATickLogsSamplesThatFollowTheOutputPattern()
+    {
+        using (var form = Ui.Open<MFun2.Form1>("P1602_BOARDS"))
+        {
+            Ui.Find<Button>(form, "btnActive").PerformClick();
+            var log = Ui.Find<ListBox>(form, "lbxData").Items;
+            Ui.RunUntil(() => log.Count == 499);
+            // A/D channel 0 reads D/A 0, whose codes 0..4095 span -10..10 V.
+            for (int i = 1; i <= 499; i++)
+                Assert.Equal(i + "->" + Card1602.Raw(Pattern(i) / 4095.0 * 20 - 10), log[i - 1]);
+        }
+    }
+}
