@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System.Drawing;
 using System.Windows.Forms;
 using Xunit;
@@ -18,18 +19,33 @@ public class CardTests
         return rows;
     }
 
+    // The rows where the plot's first column has the colour.
+    static List<int> FirstColumn(Bitmap plot, Color colour)
+    {
+        var rows = new List<int>();
+        for (int y = 0; y < plot.Height; y++)
+            if (plot.GetPixel(0, y).ToArgb() == colour.ToArgb()) rows.Add(y);
+        return rows;
+    }
+
+    static Card.Form1 OpenWithTwoBoards(int first, int second, int secondBoard)
+    {
+        var form = Ui.Open<Card.Form1>("P1202_BOARDS", 2);
+        Ui.Find<ComboBox>(form, "cbxScanCH1").SelectedIndex = first;
+        Ui.Find<ComboBox>(form, "cbxScanCH2").SelectedIndex = second;
+        Ui.Find<NumericUpDown>(form, "nudActive1").Value = secondBoard;
+        Ui.Find<ComboBox>(form, "cbxScanCH3").SelectedIndex = 6;
+        return form;
+    }
+
     [Theory]
     [InlineData(3, 0, "Blue", "Red")]
     [InlineData(0, 3, "Red", "Blue")]
     public void TwoBoardsScanAndDrawUntilStopWithTheLegendInChannelOrder(int first, int second, string firstLegend, string secondLegend)
     {
-        using (var form = Ui.Open<Card.Form1>("P1202_BOARDS", 2))
+        using (var form = OpenWithTwoBoards(first, second, 1))
         {
             var active = Ui.Find<Button>(form, "btnActive");
-            Ui.Find<ComboBox>(form, "cbxScanCH1").SelectedIndex = first;
-            Ui.Find<ComboBox>(form, "cbxScanCH2").SelectedIndex = second;
-            Ui.Find<NumericUpDown>(form, "nudActive1").Value = 1;
-            Ui.Find<ComboBox>(form, "cbxScanCH3").SelectedIndex = 5;
             Bitmap plot = null;
             Ui.Later(() => { plot = Ui.Screenshot(Ui.Find<PictureBox>(form, "pbGB")); active.PerformClick(); }, 500);
             active.PerformClick();
@@ -38,11 +54,26 @@ public class CardTests
             Assert.Equal(Color.FromName(firstLegend), Ui.Find<Label>(form, "Label4").ForeColor);
             Assert.Equal(Color.FromName(secondLegend), Ui.Find<Label>(form, "Label5").ForeColor);
             // The lower channel draws red: channel 0, wired to D/A 0 at 0 V, is the centre line.
-            // Channel 3 draws blue and board 1's channel 5 black: 4 V sines, codes 409..3685,
+            // Channel 3 draws blue and board 1's channel 6 black: 4 V sines, codes 409..3685,
             // rows 10 to 90 of the 100-row plot.
             Assert.InRange(Rows(plot, Color.Red), 1, 2);
             Assert.InRange(Rows(plot, Color.Blue), 78, 82);
             Assert.InRange(Rows(plot, Color.Black), 78, 82);
+            // Board 1 reads 300 samples a time, so the drawn block starts at phase 40 of 60:
+            // -3.46 V, row 85, going on to row 86 at the next point.
+            Assert.NotEmpty(FirstColumn(plot, Color.Black));
+            Assert.All(FirstColumn(plot, Color.Black), row => Assert.InRange(row, 83, 88));
+        }
+    }
+
+    [Fact]
+    public void ABoardPastTheTotalFailsToActivate()
+    {
+        using (var form = OpenWithTwoBoards(0, 1, 5))
+        {
+            var active = Ui.Find<Button>(form, "btnActive");
+            Ui.Later(active.PerformClick, 300);
+            Assert.Equal("Fail to active the board!!", Ui.MessageDuring(active.PerformClick));
         }
     }
 }

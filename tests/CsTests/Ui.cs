@@ -25,8 +25,8 @@ static class Ui
     }
 
     /// <summary>
-    /// Runs action, closing the first message box that opens meanwhile; returns its text, or
-    /// null when none opened.
+    /// Runs action, closing the message boxes that open meanwhile; returns the first one's text,
+    /// or null when none opened.
     /// </summary>
     public static string MessageDuring(Action action)
     {
@@ -36,9 +36,10 @@ static class Ui
             timer.Tick += delegate
             {
                 foreach (Form box in new ArrayList(Application.OpenForms))
-                    if (text == null && box.GetType().Name == "MessageBoxForm")
+                    if (box.GetType().Name == "MessageBoxForm")
                     {
-                        text = (string)box.GetType().GetField("msgbox_text", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(box);
+                        if (text == null)
+                            text = (string)box.GetType().GetField("msgbox_text", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(box);
                         box.Close();
                     }
             };

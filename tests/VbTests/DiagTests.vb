@@ -38,6 +38,11 @@ Public Class DiagTests
             Ui.RunUntil(Function() shown.Text <> "")
             Assert.Equal("Channel 0 DA(HEX)=A66", shown.Text)
             Assert.Equal(Format(CSng(Cards.DaVolts(2662)), "###,###.000"), read.Text)
+            ' The plot of channel 0 is a flat red line, from its first point on.
+            Ui.Find(form, "TabControl1").SelectedTab = Ui.Find(form, "tpgAD")
+            shown.Text = ""
+            Ui.RunUntil(Function() shown.Text <> "")
+            Assert.InRange(Ui.RowsShowing(Ui.Find(form, "pbGB"), Color.Red), 1, 2)
 
             typed.Text = "12"
             shown.Text = ""

@@ -20,16 +20,16 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs action, closing the first message box that opens meanwhile; returns its text, or
-    ''' Nothing when none opened.
+    ''' Runs action, closing the message boxes that open meanwhile; returns the first one's text,
+    ''' or Nothing when none opened.
     ''' </summary>
     Function MessageDuring(ByVal action As Action) As String
         Dim text As String = Nothing
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
                                        For Each box As Form In New ArrayList(Application.OpenForms)
-                                           If text Is Nothing AndAlso box.GetType().Name = "MessageBoxForm" Then
-                                               text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                           If box.GetType().Name = "MessageBoxForm" Then
+                                               If text Is Nothing Then text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
                                                box.Close()
                                            End If
                                        Next
@@ -67,6 +67,15 @@ Module Ui
                                End Sub
         timer.Start()
     End Sub
+
+    ''' <summary>How many rows of what the screen shows of a control hold a pixel of the colour.</summary>
+    Function RowsShowing(ByVal control As Control, ByVal colour As Color) As Integer
+        Dim shot As New Bitmap(control.Width, control.Height)
+        Using g As Graphics = Graphics.FromImage(shot)
+            g.CopyFromScreen(control.PointToScreen(Point.Empty), Point.Empty, control.Size)
+        End Using
+        Return Enumerable.Range(0, shot.Height).Count(Function(y) Enumerable.Range(0, shot.Width).Any(Function(x) shot.GetPixel(x, y).ToArgb() = colour.ToArgb()))
+    End Function
 
     ''' <summary>Lets the form's timers run until done holds.</summary>
     Sub RunUntil(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
