@@ -126,9 +126,9 @@ namespace MFun2
                 PointF FirstPx = new PointF();
                 PointF SecondPx = new PointF();					//define
 
-                // Repaint first so the previous trace is wiped; lines drawn through CreateGraphics
-                // are not kept by the control.
-                this.Refresh();
+                // Repaint the box first so the previous trace is wiped; lines drawn through
+                // CreateGraphics are not kept by the control.
+                pbGB.Refresh();
                 FirstPx.X = 0;
                 // Signed reading mapped to 0-100 pixels, positive upward: 0 gives y=50, 32767
                 // gives about 0, -32768 gives 100.

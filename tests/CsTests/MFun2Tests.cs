@@ -1,3 +1,5 @@
+using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 using Xunit;
 
@@ -12,7 +14,7 @@ public class MFun2Tests
     }
 
     [Fact]
-    public void ATickLogsSamplesThatFollowTheOutputPattern()
+    public void ATickLogsAndDrawsSamplesThatFollowTheOutputPattern()
     {
         using (var form = Ui.Open<MFun2.Form1>("P1602_BOARDS"))
         {
@@ -22,6 +24,17 @@ public class MFun2Tests
             // A/D channel 0 reads D/A 0, whose codes 0..4095 span -10..10 V.
             for (int i = 1; i <= 499; i++)
                 Assert.Equal(i + "->" + Card1602.Raw(Pattern(i) / 4095.0 * 20 - 10), log[i - 1]);
+
+            // Once the tick is over and its repaints have run, the box still shows the red trace:
+            // from row 51, just under the blue zero line, down to row 75 (-5 V, the ramps' foot),
+            // and along row 62 (the -2.5 V step).
+            Ui.Find<Button>(form, "btnActive").PerformClick();
+            var clock = System.Diagnostics.Stopwatch.StartNew();
+            Ui.RunUntil(() => clock.ElapsedMilliseconds > 500);
+            var plot = Ui.Screenshot(Ui.Find<PictureBox>(form, "pbGB"));
+            var red = Enumerable.Range(0, plot.Height).Where(y => Enumerable.Range(0, plot.Width).Any(x => plot.GetPixel(x, y).ToArgb() == Color.Red.ToArgb())).ToList();
+            Assert.Equal(Enumerable.Range(51, 25), red);
+            Assert.True(Enumerable.Range(195, 60).All(x => plot.GetPixel(x, 62).ToArgb() == Color.Red.ToArgb()));
         }
     }
 }
