@@ -46,40 +46,7 @@ uint16_t P1202_DriverInit(uint16_t *total)
     return init_boards("P1202_BOARDS", total);
 }
 
-uint16_t P1202_DriverClose(void) { return 0; }
-
-uint16_t P1202_ActiveBoard(uint16_t number) { return select_board(number); }
-
-uint16_t P1202_Do(uint16_t word)
-{
-    boards[active].digital = word;
-    return 0;
-}
-
-uint16_t P1202_Di(uint16_t *word)
-{
-    *word = boards[active].digital;
-    return 0;
-}
-
-uint16_t P1202_Da(uint16_t channel, uint16_t code)
-{
-    boards[active].da[channel & 1] = da_volts(code);
-    return 0;
-}
-
-uint16_t P1202_SetChannelConfig(uint16_t channel, uint16_t config)
-{
-    (void)config;
-    boards[active].channel = channel;
-    return 0;
-}
-
-uint16_t P1202_DelayUs(uint16_t us)
-{
-    wait_us(us);
-    return 0;
-}
+SHARED_ENTRY_POINTS(P1202)
 
 uint16_t P1202_AdsPolling(float *buffer, uint16_t count)
 {

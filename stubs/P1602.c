@@ -25,40 +25,7 @@ uint16_t P1602_DriverInit(uint16_t *total)
     return init_boards("P1602_BOARDS", total);
 }
 
-uint16_t P1602_DriverClose(void) { return 0; }
-
-uint16_t P1602_ActiveBoard(uint16_t number) { return select_board(number); }
-
-uint16_t P1602_Do(uint16_t word)
-{
-    boards[active].digital = word;
-    return 0;
-}
-
-uint16_t P1602_Di(uint16_t *word)
-{
-    *word = boards[active].digital;
-    return 0;
-}
-
-uint16_t P1602_Da(uint16_t channel, uint16_t code)
-{
-    boards[active].da[channel & 1] = da_volts(code);
-    return 0;
-}
-
-uint16_t P1602_SetChannelConfig(uint16_t channel, uint16_t config)
-{
-    (void)config;
-    boards[active].channel = channel;
-    return 0;
-}
-
-uint16_t P1602_DelayUs(uint16_t us)
-{
-    wait_us(us);
-    return 0;
-}
+SHARED_ENTRY_POINTS(P1602)
 
 uint16_t P1602_AdPolling(float *volts)
 {

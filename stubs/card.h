@@ -65,3 +65,40 @@ static void wait_us(unsigned us)
     struct timespec ts = { us / 1000000, (long)(us % 1000000) * 1000 };
     nanosleep(&ts, NULL);
 }
+
+/* The entry points both drivers have alike, each named with the card's prefix, as P1202_Do. */
+#define SHARED_ENTRY_POINTS(card) \
+uint16_t card##_DriverClose(void) { return 0; } \
+\
+uint16_t card##_ActiveBoard(uint16_t number) { return select_board(number); } \
+\
+uint16_t card##_Do(uint16_t word) \
+{ \
+    boards[active].digital = word; \
+    return 0; \
+} \
+\
+uint16_t card##_Di(uint16_t *word) \
+{ \
+    *word = boards[active].digital; \
+    return 0; \
+} \
+\
+uint16_t card##_Da(uint16_t channel, uint16_t code) \
+{ \
+    boards[active].da[channel & 1] = da_volts(code); \
+    return 0; \
+} \
+\
+uint16_t card##_SetChannelConfig(uint16_t channel, uint16_t config) \
+{ \
+    (void)config; \
+    boards[active].channel = channel; \
+    return 0; \
+} \
+\
+uint16_t card##_DelayUs(uint16_t us) \
+{ \
+    wait_us(us); \
+    return 0; \
+}
