@@ -5,20 +5,6 @@ using Xunit;
 
 public class CardTests
 {
-    // How many rows of the plot hold a pixel of the colour.
-    static int Rows(Bitmap plot, Color colour)
-    {
-        int rows = 0;
-        for (int y = 0; y < plot.Height; y++)
-            for (int x = 0; x < plot.Width; x++)
-                if (plot.GetPixel(x, y).ToArgb() == colour.ToArgb())
-                {
-                    rows++;
-                    break;
-                }
-        return rows;
-    }
-
     // The rows where the plot's first column has the colour.
     static List<int> FirstColumn(Bitmap plot, Color colour)
     {
@@ -56,9 +42,9 @@ public class CardTests
             // The lower channel draws red: channel 0, wired to D/A 0 at 0 V, is the centre line.
             // Channel 3 draws blue and board 1's channel 6 black: 4 V sines, codes 409..3685,
             // rows 10 to 90 of the 100-row plot.
-            Assert.InRange(Rows(plot, Color.Red), 1, 2);
-            Assert.InRange(Rows(plot, Color.Blue), 78, 82);
-            Assert.InRange(Rows(plot, Color.Black), 78, 82);
+            Assert.InRange(Ui.Rows(plot, Color.Red).Count, 1, 2);
+            Assert.InRange(Ui.Rows(plot, Color.Blue).Count, 78, 82);
+            Assert.InRange(Ui.Rows(plot, Color.Black).Count, 78, 82);
             // Board 1 reads 300 samples a time, so the drawn block starts at phase 40 of 60:
             // -3.46 V, row 85, going on to row 86 at the next point.
             Assert.NotEmpty(FirstColumn(plot, Color.Black));

@@ -32,8 +32,7 @@ public class MFun2Tests
             var clock = System.Diagnostics.Stopwatch.StartNew();
             Ui.RunUntil(() => clock.ElapsedMilliseconds > 500);
             var plot = Ui.Screenshot(Ui.Find<PictureBox>(form, "pbGB"));
-            var red = Enumerable.Range(0, plot.Height).Where(y => Enumerable.Range(0, plot.Width).Any(x => plot.GetPixel(x, y).ToArgb() == Color.Red.ToArgb())).ToList();
-            Assert.Equal(Enumerable.Range(51, 25), red);
+            Assert.Equal(Enumerable.Range(51, 25), Ui.Rows(plot, Color.Red));
             Assert.True(Enumerable.Range(195, 60).All(x => plot.GetPixel(x, 62).ToArgb() == Color.Red.ToArgb()));
         }
     }

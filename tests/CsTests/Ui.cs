@@ -1,7 +1,9 @@
 using System;
 using System.Collections;
+using System.Collections.Generic;
 using System.Diagnostics;
 using System.Drawing;
+using System.Linq;
 using System.Reflection;
 using System.Threading;
 using System.Windows.Forms;
@@ -90,5 +92,11 @@ static class Ui
         using (var g = Graphics.FromImage(shot))
             g.CopyFromScreen(control.PointToScreen(Point.Empty), Point.Empty, control.Size);
         return shot;
+    }
+
+    /// <summary>The rows of a picture that hold a pixel of the colour.</summary>
+    public static List<int> Rows(Bitmap picture, Color colour)
+    {
+        return Enumerable.Range(0, picture.Height).Where(y => Enumerable.Range(0, picture.Width).Any(x => picture.GetPixel(x, y).ToArgb() == colour.ToArgb())).ToList();
     }
 }
