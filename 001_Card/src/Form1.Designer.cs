@@ -279,6 +279,7 @@ namespace Card
             this.Name = "Form1";
             this.Text = "Capture Card";
             this.Load += new System.EventHandler(this.Form1_Load);
+            this.FormClosed += new System.Windows.Forms.FormClosedEventHandler(this.Form1_FormClosed);
             ((System.ComponentModel.ISupportInitialize)nudActive1).EndInit();
             GroupBox3.ResumeLayout(false);
             GroupBox3.PerformLayout();

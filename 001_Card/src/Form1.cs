@@ -125,12 +125,16 @@ namespace Card
                 point1 = point2;
                 point3 = point4;
             }
+            g.Dispose();
             Application.DoEvents();
         }
 
         // Active Button
         private void btnActive_Click(object sender, EventArgs e)
         {
+            // The button text doubles as the run flag. A click during the loop re-enters this
+            // handler, which only sets the text back to "Active" and so ends the loop below.
+            if (btnActive.Text != "Active") { btnActive.Text = "Active"; return; }
 
             if (nudActive.Value > Convert.ToInt16(tbxTotal.Text) | nudActive.Value < 0)
             {
@@ -141,6 +145,7 @@ namespace Card
             if (a != 0)
             {
                 MessageBox.Show("Fail to active the board!!");
+                return;
             }
 
 
@@ -188,6 +193,7 @@ namespace Card
                 if (a != 0)
                 {
                     MessageBox.Show("Fail to active the board!!");
+                    return;
                 }
                 for (ushort b = 0; b <= 31; b++)
                 {
@@ -211,9 +217,7 @@ namespace Card
                 }
             }
 
-            // The button text doubles as the run flag. A click during the loop re-enters this
-            // handler, sets the text back to "Active", and so ends the loop below.
-            if (btnActive.Text == "Active") btnActive.Text = "STOP"; else { btnActive.Text = "Active"; return; }
+            btnActive.Text = "STOP";
             do
             {
                 ushort wStatus0, wStatus1;
@@ -223,8 +227,10 @@ namespace Card
                 /////////////////
                 a = P1202.Card0_ReadStatus(out wCard0Buf[0], out wCard0Buf1[0], out BufSize,
                                             out SamplingRate, out wStatus0);
-                // This lets button clicks be handled between reads.
+                // This lets button clicks be handled between reads. Exit or closing the window
+                // there disposes the form, which ends the loop.
                 Application.DoEvents();
+                if (IsDisposed) return;
                 if (a == 0)
                 {
                     ShowWave();
@@ -248,6 +254,7 @@ namespace Card
                     a = P1202.Card1_ReadStatus(out wCard1Buf[0], out wCard1Buf1[0], out BufSize,
                                                 out SamplingRate, out wStatus1);
                     Application.DoEvents();
+                    if (IsDisposed) return;
                     if (a == 0)
                     {
                         ShowWave();
@@ -274,6 +281,12 @@ namespace Card
             P1202.DriverClose();
             Application.Exit();
             this.Close();
+        }
+
+        // Closing the window by any route also releases the driver.
+        private void Form1_FormClosed(object sender, FormClosedEventArgs e)
+        {
+            P1202.DriverClose();
         }
     }
 }

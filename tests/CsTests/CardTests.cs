@@ -53,13 +53,40 @@ public class CardTests
     }
 
     [Fact]
-    public void ABoardPastTheTotalFailsToActivate()
+    public void ABoardPastTheTotalFailsToActivateAndNoScanStarts()
     {
         using (var form = OpenWithTwoBoards(0, 1, 5))
         {
             var active = Ui.Find<Button>(form, "btnActive");
-            Ui.Later(active.PerformClick, 300);
+            string later = null;
+            Ui.Later(() => { later = active.Text; if (later == "STOP") active.PerformClick(); }, 300);
             Assert.Equal("Fail to active the board!!", Ui.MessageDuring(active.PerformClick));
+            Ui.RunUntil(() => later != null);
+            Assert.Equal("Active", later);
         }
+    }
+
+    [Fact]
+    public void StopEndsTheScanWithoutSettingItUpAgain()
+    {
+        using (var form = OpenWithTwoBoards(0, 3, 1))
+        {
+            // A channel picked during the scan is for the next start: the legend stays.
+            var active = Ui.Find<Button>(form, "btnActive");
+            Ui.Later(() => { Ui.Find<ComboBox>(form, "cbxScanCH1").SelectedIndex = 31; active.PerformClick(); }, 300);
+            active.PerformClick();
+
+            Assert.Equal("Active", active.Text);
+            Assert.Equal(Color.Red, Ui.Find<Label>(form, "Label4").ForeColor);
+        }
+    }
+
+    [Fact]
+    public void ExitDuringTheScanEndsIt()
+    {
+        var form = OpenWithTwoBoards(0, 1, 1);
+        Ui.Later(Ui.Find<Button>(form, "btnExit").PerformClick, 300);
+        Ui.Find<Button>(form, "btnActive").PerformClick();
+        Assert.True(form.IsDisposed);
     }
 }
