@@ -32,4 +32,13 @@ public class ExtTriTests
             }
         }
     }
+
+    [Fact]
+    public void ExitDuringTheScansEndsThem()
+    {
+        var form = Ui.Open<MagicScan.Form1>("P1602_BOARDS");
+        Ui.Later(Ui.Find<Button>(form, "btnExit").PerformClick, 300);
+        Ui.Find<Button>(form, "btnActive").PerformClick();
+        Assert.True(form.IsDisposed);
+    }
 }

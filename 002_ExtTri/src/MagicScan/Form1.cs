@@ -264,6 +264,7 @@ namespace MagicScan
             this.Name = "Form1";
             this.Text = "External Trigger";
             this.Load += new System.EventHandler(this.Form1_Load);
+            this.FormClosed += new System.Windows.Forms.FormClosedEventHandler(this.Form1_FormClosed);
             this.GroupBox3.ResumeLayout(false);
             this.GroupBox3.PerformLayout();
             ((System.ComponentModel.ISupportInitialize)(this.pbGB)).EndInit();
@@ -295,11 +296,13 @@ namespace MagicScan
 		    if (nudActive.Value > System.Convert.ToInt16(tbxTotal.Text) || nudActive.Value < 0)   //檢查設定值是否超出範圍
 		    {
                 System.Windows.Forms.MessageBox.Show("Invalid board number, Pls retry!!", "Error!!");
+                return;
 		    }
 		    uint RetCode = P1602.ActiveBoard(Convert.ToUInt16(nudActive.Value));
 		    if (RetCode != 0)
 		    {
 				System.Windows.Forms.MessageBox.Show("Fail to active the board!!");
+                return;
 		    }						
             if (btnActive.Text == "Active")
 		    {
@@ -314,7 +317,7 @@ namespace MagicScan
 		
 		    // Scans repeat while the button reads STOP. A second click is handled inside the
 		    // DoEvents calls below. That nested call flips the text back to Active and returns,
-		    // which ends this loop.
+		    // which ends this loop, as Exit or closing the window there does.
 		    do
 		    {
 		    UInt16 wStatus = 0;
@@ -342,6 +345,7 @@ namespace MagicScan
 		    if ((RetValue != 0))
 		    {
 			    System.Windows.Forms.MessageBox.Show("The Return Error Code = " + RetValue);
+			    btnActive.Text = "Active";
 			    return;
 		    }
 
@@ -362,41 +366,42 @@ namespace MagicScan
 
 		    uint dwCount;
 		    uint dwRate;
-		    // Polls every 10 ms. A status of 0 or 1 keeps waiting. Anything higher ends the wait
-		    // and is then matched against 2, 4 and 8.
+		    // Polls every 10 ms. A status of 0 or 1 keeps waiting while the scan started. Anything
+		    // higher ends the wait and is then matched against 2, 4 and 8.
 		    do  //等待掃描結束！
 		    {
 			    P1602.ReadScanStatus(out wStatus, out dwCount, out dwRate);
 			    Thread.Sleep(10);
-		    }while(wStatus <= 1);
+		    }while(wStatus <= 1 && RetValue == 0);
 
-            if (wStatus > 1)  //檢查掃描故障碼
+            if (wStatus > 1 || RetValue != 0)  //檢查掃描故障碼
 		    {
 			    P1602.StopMagicScan();
 			    if (wStatus == 2)
 			    {
 				    System.Windows.Forms.MessageBox.Show("TimeOut 1");
-				    btnActive.Text = "START";
+				    btnActive.Text = "Active";
 				    return;
 			    }
     				
 			    if (wStatus == 4)
 			    {
 				    System.Windows.Forms.MessageBox.Show("TimeOut 2");
-				    btnActive.Text = "START";
+				    btnActive.Text = "Active";
 				    return;
 			    }
     					
 			    if (wStatus == 8)
 			    {
 				    System.Windows.Forms.MessageBox.Show("Overflow!!!!");
-				    btnActive.Text = "START";
+				    btnActive.Text = "Active";
 				    return;
 			    }
     				
 			    if ((RetValue != 0))
 			    {
 				    System.Windows.Forms.MessageBox.Show("The Return Error Code = " + RetValue);
+				    btnActive.Text = "Active";
 				    return;
 			    }
 		    }
@@ -439,6 +444,8 @@ namespace MagicScan
 			    i += 1;
 
 		    }
+		    grfx.Dispose();
+		    myPen.Dispose();
 		    // Pumps pending messages so the plot shows and a STOP click can be seen between scans.
 		    Application.DoEvents();
 
@@ -449,7 +456,7 @@ namespace MagicScan
 		    }
 
 		    Application.DoEvents();
-		    } while (btnActive.Text == "STOP");
+		    } while (btnActive.Text == "STOP" && !IsDisposed);
 
         }
 	
@@ -458,6 +465,12 @@ namespace MagicScan
 		    P1602.DriverClose();
 		    System.Windows.Forms.Application.Exit();
 		    this.Close();
+	    }
+
+	    // Closing the window by any route also releases the driver.
+	    private void Form1_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e)
+	    {
+		    P1602.DriverClose();
 	    }
 	
 	    private void Form1_Load(object sender, System.EventArgs e)
