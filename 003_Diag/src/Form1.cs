@@ -236,6 +236,7 @@ namespace Diag
 			if(ReturnCode != 0)
 			{
 				MessageBox.Show("Fail to active the board!!"); 
+				return;
 			}
 		
 			// The button caption doubles as the run state, so it must match the designer text
@@ -258,6 +259,13 @@ namespace Diag
 			P1202.DriverClose();
 			Application.Exit(); 
 			this.Close();
+		}
+
+		private void Form1_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e)
+		{
+			// Closing the window by any route stops the timer and releases the driver.
+			timer1.Enabled = false;
+			P1202.DriverClose();
 		}
 
 		private void timer1_Tick(object sender, System.EventArgs e)
@@ -286,14 +294,14 @@ namespace Diag
 			//	**************************************
 			//	***     Get D/A channel value      ***
 			//	**************************************
-			if(Convert.ToDouble(tbxDa0.Text)<= 10 & Convert.ToDouble(tbxDa0.Text)>= -10)
+			if(double.TryParse(tbxDa0.Text, out double da0) && da0<= 10 & da0>= -10)
 			{
 				// Maps -10..10 V onto the 0..4095 DA code, with the cast truncating. For example,
 				// 0 V gives 10/20*4095 = 2047.5, stored as 2047 (0x7FF); 10 V gives 4095 and 5 V
 				// gives 3071.
 				DaVal0 = (ushort)((Convert.ToDouble(tbxDa0.Text) + 10)/20*4095);
 			}
-			if(Convert.ToDouble(tbxDa1.Text)<= 10 & Convert.ToDouble(tbxDa1.Text)>= -10)
+			if(double.TryParse(tbxDa1.Text, out double da1) && da1<= 10 & da1>= -10)
 			{
 				DaVal1 = (ushort)((Convert.ToDouble(tbxDa1.Text) + 10)/20*4095);
 			}
@@ -318,8 +326,10 @@ namespace Diag
 			zz = (ushort)(zz + P1202.AdsPolling(out fBufferC0[0], 100));
 			if(zz != 0)
 			{
+				timer1.Enabled = false;
+				btnActive.Text = "Active";
 				MessageBox.Show("The Return Error Code = " + Convert.ToString(zz));
-				// Returning here skips the second channel and the plot for this tick.
+				// Returning here stops the run, skipping the second channel and the plot.
 				return;
 			}
 			// Negatives show in parentheses and zero shows as "0". For example, -1.5 gives
@@ -332,6 +342,8 @@ namespace Diag
 			zz = (ushort)(zz + P1202.AdsPolling(out fBufferC1[0], 100));
 			if(zz != 0)
 			{
+				timer1.Enabled = false;
+				btnActive.Text = "Active";
 				MessageBox.Show("The Return Error Code = " + Convert.ToString(zz));
 				return;
 			}
@@ -375,6 +387,7 @@ namespace Diag
 				ax = aSx;
 				aY0 = aSy;
 			}		
+			grf.Dispose();
 			Application.DoEvents();	
 		}
 
@@ -390,7 +403,7 @@ namespace Diag
 
 		private void tbxDa0_TextChanged(object sender, System.EventArgs e)
 		{
-			if(!(Convert.ToSingle(tbxDa0.Text) <= 10 & Convert.ToSingle(tbxDa0.Text) >= -10))
+			if(!(float.TryParse(tbxDa0.Text, out float da0) && da0 <= 10 & da0 >= -10))
 			{
 				DaVal0 = 0x7ff;  // to get the value '0'
 				// Setting Value from code does not raise Scroll, so the out-of-range text stays in
@@ -401,7 +414,7 @@ namespace Diag
 
 		private void tbxDa1_TextChanged(object sender, System.EventArgs e)
 		{
-			if(!(Convert.ToSingle(tbxDa1.Text) <= 10 & Convert.ToSingle(tbxDa1.Text) >= -10))
+			if(!(float.TryParse(tbxDa1.Text, out float da1) && da1 <= 10 & da1 >= -10))
 			{
 				DaVal1 = 0x7ff;  // to get the value '0'
 				tbrDa1.Value = 0;
@@ -1779,6 +1792,7 @@ namespace Diag
             this.Name = "Form1";
             this.Text = "Diag";
             this.Load += new System.EventHandler(this.Form1_Load);
+            this.FormClosed += new System.Windows.Forms.FormClosedEventHandler(this.Form1_FormClosed);
             ((System.ComponentModel.ISupportInitialize)(this.nudActive)).EndInit();
             this.tabControl1.ResumeLayout(false);
             this.tabPage1.ResumeLayout(false);

@@ -31,7 +31,7 @@ public class DiagTests
     }
 
     [Fact]
-    public void TypedVoltageShowsInHexAndComesBackOnChannelZeroAndOutOfRangeResetsToMidScale()
+    public void TypedVoltageShowsInHexAndComesBackOnChannelZeroAndOutOfRangeOrNoNumberResetsToMidScale()
     {
         using (var form = OpenActive())
         {
@@ -53,6 +53,12 @@ public class DiagTests
             Assert.Equal("Channel 0 DA(HEX)=7ff", shown.Text);
             Assert.Equal("(0.002)", read.Text);
             Assert.Equal(0, Ui.Find<TrackBar>(form, "tbrDa0").Value);
+
+            // A lone minus sign, typed before a number, keeps mid-scale and the ticks running.
+            typed.Text = "-";
+            shown.Text = "";
+            Ui.RunUntil(() => shown.Text != "");
+            Assert.Equal("Channel 0 DA(HEX)=7ff", shown.Text);
         }
     }
 }
