@@ -97,11 +97,13 @@ Public Class Form1
 
         If Val(tscActive.Text) > Val(tstTotal.Text) Or Val(tscActive.Text) < 0 Then
             MsgBox("Invalid board number, Pls retry!!", , "Error!!")
+            If tsbActive.Text = "Active" Then Exit Sub
         End If
 
         status = P1602_ActiveBoard(tscActive.SelectedIndex)
         If (status <> 0) Then
             MsgBox("Fail to active the board!!")
+            If tsbActive.Text = "Active" Then Exit Sub
         End If
         ' The button caption doubles as the running flag. Changing the "Active" text breaks the
         ' toggle.
@@ -171,10 +173,12 @@ Public Class Form1
 
         ErrCount = P1602_SetChannelConfig(cbxSelCh1.SelectedIndex, 0)
         ErrCount = ErrCount + P1602_DelayUs(23)
-        ' Errors from the three calls are summed, so any nonzero return stops this tick before
+        ' Errors from the three calls are summed, so any nonzero return stops the run before
         ' display and plotting.
         ErrCount = ErrCount + P1602_AdsPolling(fBufferC0(0), wData)
         If (ErrCount <> 0) Then
+            Timer1.Enabled = False
+            tsbActive.Text = "Active"
             ErrCount = MsgBox("The Return Error Code = " + Str(ErrCount), , "P1602 Return Error Code !")
             Exit Sub
         End If
@@ -184,6 +188,8 @@ Public Class Form1
         ErrCount = ErrCount + P1602_DelayUs(23)
         ErrCount = ErrCount + P1602_AdsPolling(fBufferC1(0), wData)
         If (ErrCount <> 0) Then
+            Timer1.Enabled = False
+            tsbActive.Text = "Active"
             ErrCount = MsgBox("The Return Error Code = " + Str(ErrCount), , "P1602 Return Error Code !")
             Exit Sub
         End If
@@ -230,6 +236,9 @@ Public Class Form1
             cy1.DrawLine(pnY1, py1.X, py1.Y, py2.X, py2.Y)
             py1 = py2
         Next ChanCount
+        cy1.Dispose()
+        pnY1.Dispose()
+        pnY2.Dispose()
         Application.DoEvents()
     End Sub
 
@@ -244,7 +253,7 @@ Public Class Form1
     End Sub
 
     Private Sub tbxDa0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxDa0.TextChanged
-        If CShort(Val(tbxDa0.Text)) <= 10 And CShort(Val(tbxDa0.Text)) >= -10 Then
+        If Math.Round(Val(tbxDa0.Text)) <= 10 And Math.Round(Val(tbxDa0.Text)) >= -10 Then
         Else
             ' Out-of-range text resets the output to mid-scale. Setting the trackbar value from
             ' code does not raise Scroll, so the text box keeps the bad text and the timer keeps
@@ -255,7 +264,7 @@ Public Class Form1
     End Sub
 
     Private Sub tbxDa1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxDa1.TextChanged
-        If CShort(Val(tbxDa1.Text)) <= 10 And CShort(Val(tbxDa1.Text)) >= -10 Then
+        If Math.Round(Val(tbxDa1.Text)) <= 10 And Math.Round(Val(tbxDa1.Text)) >= -10 Then
         Else
             DaVal1 = 2047
             tbrDa1.Value = 0

@@ -50,6 +50,14 @@ Public Class DiagTests
             Assert.Equal("Channel 0 DA(HEX)=7FF", shown.Text)
             Assert.Equal(Format(CSng(Cards.DaVolts(&H7FF)), "###,###.000"), read.Text)
             Assert.Equal(0, Ui.Find(form, "tbrDa0").Value)
+
+            ' Past the 16-bit range too, on either channel.
+            typed.Text = "40000"
+            Ui.Find(form, "tbxDa1").Text = "40000"
+            shown.Text = ""
+            Ui.RunUntil(Function() shown.Text <> "")
+            Assert.Equal("Channel 0 DA(HEX)=7FF", shown.Text)
+            Assert.Equal("Channel 1 DA(HEX)=7FF", Ui.Find(form, "gbxDa1").Text)
         End Using
     End Sub
 End Class
