@@ -54,6 +54,9 @@ Public Class Form1
         ErrorCode = P1202_ActiveBoard(nudActive.Value)
         If ErrorCode <> 0 Then
             MsgBox("Fail to active the board!!")
+            btnActive.Text = "&Active"
+            btnExit.Enabled = True
+            Exit Sub
         End If
         wCount = 200000 '-- ADC count
         wDelay = 400
@@ -76,6 +79,12 @@ Public Class Form1
         ExpectedTime = wCount / freq
         '-- high speed continuous
         ErrorCode = P1202_FunB_Start(wDelay, wChannelStatus(0), wChannelConfig(0), Buffer0(0), wCount, wState)
+        If ErrorCode <> 0 Then
+            MsgBox("FunB() Error:" + Hex(ErrorCode), vbCritical, "")
+            btnActive.Text = "&Active"
+            btnExit.Enabled = True
+            Exit Sub
+        End If
         Counter = GetTickCount()
 
 
@@ -86,8 +95,9 @@ Public Class Form1
             wCount = GetTickCount()
             CurrentSeconds = ((wCount - Counter) \ 1000)
             If (CurrentSeconds <> ShowSeconds) Then
-                ' Elapsed whole seconds as a percent of the expected time, e.g. 5 / 10 * 100 = 50.
-                ProgressBar1.Value = CSng(CurrentSeconds) / ExpectedTime * 100
+                ' Elapsed whole seconds as a percent of the expected time, e.g. 5 / 10 * 100 = 50,
+                ' held at 100 when the capture takes longer.
+                ProgressBar1.Value = Math.Min(CSng(CurrentSeconds) / ExpectedTime * 100, 100)
             End If
             Sleep(10)
             ShowSeconds = CurrentSeconds
@@ -110,6 +120,11 @@ Public Class Form1
         P1202_DriverClose()
         Application.Exit()
         Me.Close()
+    End Sub
+
+    ' Closing the window by any route also releases the driver.
+    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        P1202_DriverClose()
     End Sub
 
     Private Sub ShowWave()
@@ -171,6 +186,7 @@ Public Class Form1
             point7 = point8
             lbxData.Items.Add((i & "   " & AI1(i) & "     " & AI2(i) & "     " & AI3(i) & "     " & TMP1(i)))
         Next
+        graphic1.Dispose()
         Application.DoEvents()
 
     End Sub
