@@ -34,6 +34,7 @@ Public Class Form1
         ErrorCode = P1602_ActiveBoard(CShort(nudActive.Value))
         If ErrorCode <> 0 Then
             MsgBox("Fail to active the board!!")
+            Exit Sub
         End If
         ' The button caption doubles as the run state. Activation runs on both start and stop
         ' clicks.
@@ -58,9 +59,11 @@ Public Class Form1
             ErrorCode = P1602_SetChannelConfig(Channel, 0)
             ErrorCode = P1602_DelayUs(23) '23us
             ErrorCode = P1602_AdPolling(Value)
-            ' The first failing channel ends the tick, leaving a partial list and skipping the
+            ' The first failing channel ends the run, leaving a partial list and skipping the
             ' burst.
             If ErrorCode <> 0 Then
+                Timer1.Enabled = False
+                btnActive.Text = "Active"
                 ErrorCode = MsgBox("The Return Error Code = " & Str(ErrorCode), MsgBoxStyle.OkOnly, "P1602 Return Error Code !")
                 Exit Sub
             Else
@@ -81,6 +84,8 @@ Public Class Form1
 
         ' Only the burst call's result is checked here. Earlier codes were overwritten.
         If (ErrorCode <> 0) Then
+            Timer1.Enabled = False
+            btnActive.Text = "Active"
             ErrorCode = MsgBox("The Return Error Code = " & Str(ErrorCode), MsgBoxStyle.OkOnly, "P1602 Return Error Code !")
             Exit Sub
         Else
