@@ -10,12 +10,16 @@ Public Class Form1
         Dim wRetVal As Short
         If Val(nudActive.Value) > Val(tbxTotal.Text) Or Val(nudActive.Value) < 0 Then
             MsgBox("Invalid board number, Pls retry!!", , "Error!!")
+            Exit Sub
         End If
         '
         'To active a single board for working
         '
         wRetVal = P1602.P1602_ActiveBoard(Convert.ToInt16(nudActive.Value))
-        If wRetVal <> 0 Then MsgBox("Fail to active the board!!")
+        If wRetVal <> 0 Then
+            MsgBox("Fail to active the board!!")
+            Exit Sub
+        End If
         '
         'Prepare Digital Value
         '
@@ -57,6 +61,11 @@ Public Class Form1
         ' Releases the driver before the form closes.
         P1602.P1602_DriverClose()
         Me.Close()
+    End Sub
+
+    ' Closing the window by any route also releases the driver.
+    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        P1602.P1602_DriverClose()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -125,6 +134,8 @@ Public Class Form1
             'for future line segment drawing
             p1 = p2
         Next
+        formGraphics.Dispose()
+        myPen.Dispose()
         'To let the form handle all events
         System.Windows.Forms.Application.DoEvents()
     End Sub
