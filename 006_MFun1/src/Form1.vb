@@ -16,12 +16,12 @@ Public Class Form1
 
     Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
         Dim ret As Integer
-        ' CShort rounds to even, so the default amplitude "4.5" becomes 4; non-numeric text
-        ' throws.
-        Dim wDaFre As Int16 = CShort(tbxDaFre.Text)
-        Dim wDaWave As Int16 = CShort(tbxDaWave.Text)
-        Dim wDaAmp As Int16 = CShort(tbxDaAmp.Text)
-        Dim wAdClk As Int16 = CShort(tbxAdClk.Text)
+        ' CShort rounds to even, so the default amplitude "4.5" becomes 4; Val reads empty or
+        ' non-numeric text as 0.
+        Dim wDaFre As Int16 = CShort(Val(tbxDaFre.Text))
+        Dim wDaWave As Int16 = CShort(Val(tbxDaWave.Text))
+        Dim wDaAmp As Int16 = CShort(Val(tbxDaAmp.Text))
+        Dim wAdClk As Int16 = CShort(Val(tbxAdClk.Text))
 
         '-------Select the Board-------
 
@@ -33,6 +33,7 @@ Public Class Form1
 
         If ret Then
             MsgBox("Fail to active the board!!")
+            Exit Sub
         End If
         '----------------------------------
 
@@ -45,10 +46,10 @@ Public Class Form1
         End If
 
         Do While btnActive.Text = "STOP"
-            wDaFre = CShort(tbxDaFre.Text)
-            wDaWave = CShort(tbxDaWave.Text)
-            wDaAmp = CShort(tbxDaAmp.Text)
-            wAdClk = CShort(tbxAdClk.Text)
+            wDaFre = CShort(Val(tbxDaFre.Text))
+            wDaWave = CShort(Val(tbxDaWave.Text))
+            wDaAmp = CShort(Val(tbxDaAmp.Text))
+            wAdClk = CShort(Val(tbxAdClk.Text))
             lbxData.Items.Clear()
             tbxAdNum.Text = CStr(wNum)
 
@@ -66,6 +67,7 @@ Public Class Form1
             ' Maps -5..5 V onto the 100-pixel-high box with +5 at the top, e.g. 2.5 V gives 100 -
             ' 75 = 25 and 0 V gives 50.
             ptLast.Y = (100 - ((fBuf(0) + 5.0F) * 100.0F) / 10.0F)
+            lbxData.Items.Add(Format(fBuf(0), "#0.000"))
 
             For i = 1 To (wNum - 1)
                 ' Four pixels per sample; the last, i = 99, lands at x = 396, inside the 400-wide
@@ -77,6 +79,8 @@ Public Class Form1
                 lbxData.Items.Add(Format(fBuf(i), "#0.000"))
                 ptLast = ptCurrent
             Next i
+            GBGraphic.Dispose()
+            aryGBPen.Dispose()
 
             ' Lets a second click on btnActive run and set the caption back to "Active", which
             ' ends this loop; without it the form freezes.
@@ -98,6 +102,12 @@ Public Class Form1
         Me.Close()
 
 
+    End Sub
+
+    ' Closing the window by any route also releases the driver and ends a running loop.
+    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        P1202_DriverClose()
+        btnActive.Text = "Active"
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
