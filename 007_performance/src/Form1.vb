@@ -53,6 +53,7 @@ Public Class Form1
         w_return = P1202.P1202_ActiveBoard(nudActive.Value)
         If (w_return <> 0) Then
             MsgBox("Fail to active the board!!")
+            Exit Sub
         End If
 
         Timer1.Enabled = True
@@ -74,6 +75,8 @@ Public Class Form1
             w_return = P1202.P1202_Do(wDoValue)
             If (w_return <> 0) Then
                 w_return = MsgBox("The Return Error Code = " + Str(w_return), , "P1202 Return Error Code !")
+                Timer1.Enabled = False
+                btnActive.Text = "Active"
                 Exit Sub
             End If
         Next wLoop
@@ -98,6 +101,8 @@ Public Class Form1
             w_return = P1202.P1202_Di(wDiValue)
             If (w_return <> 0) Then
                 w_return = MsgBox("The Return Error Code = " + Str(w_return), , "P1202 Return Error Code !")
+                Timer1.Enabled = False
+                btnActive.Text = "Active"
                 Exit Sub
             End If
         Next wLoop
@@ -118,6 +123,8 @@ Public Class Form1
             w_return = P1202.P1202_Da(0, &H1234)
             If (w_return <> 0) Then
                 w_return = MsgBox("The Return Error Code = " + Str(w_return), , "P1202 Return Error Code !")
+                Timer1.Enabled = False
+                btnActive.Text = "Active"
                 Exit Sub
             End If
         Next wLoop
