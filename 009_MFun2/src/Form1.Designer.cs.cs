@@ -208,6 +208,7 @@ namespace MFun2
             this.Name = "Form1";
             this.Text = "M_Fun_2 Test";
             this.Load += new System.EventHandler(this.Form1_Load);
+            this.FormClosed += new System.Windows.Forms.FormClosedEventHandler(this.Form1_FormClosed);
             this.GroupBox1.ResumeLayout(false);
             this.GroupBox1.PerformLayout();
             ((System.ComponentModel.ISupportInitialize)(this.nudActive)).EndInit();

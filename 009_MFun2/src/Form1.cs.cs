@@ -50,7 +50,10 @@ namespace MFun2
             ReturnCode = P1602.ActiveBoard((ushort)nudActive.Value);
 
             if (ReturnCode != 0)
+            {
                 MessageBox.Show("Fail to active the board!!");
+                return;
+            }
 
             // Output is 320 codes in five runs of 64: a ramp from 2048 down to 1040 in steps of
             // 16, a ramp from 1024 up to 2032, then flat 2048, 1536 and 2048.
@@ -92,6 +95,12 @@ namespace MFun2
             P1602.DriverClose();            // close driver and relase all the resources
             Application.Exit();
             Close();
+        }
+
+        // Closing the window by any route also releases the driver.
+        private void Form1_FormClosed(object sender, FormClosedEventArgs e)
+        {
+            P1602.DriverClose();
         }
 
         private void Form1_Load(object sender, EventArgs e)
@@ -144,6 +153,8 @@ namespace MFun2
                     FirstPx = SecondPx;
 
                 }
+                g.Dispose();
+                MyPen.Dispose();
                 Application.DoEvents();
           
         }
