@@ -299,11 +299,11 @@ namespace Diag
 				// Maps -10..10 V onto the 0..4095 DA code, with the cast truncating. For example,
 				// 0 V gives 10/20*4095 = 2047.5, stored as 2047 (0x7FF); 10 V gives 4095 and 5 V
 				// gives 3071.
-				DaVal0 = (ushort)((Convert.ToDouble(tbxDa0.Text) + 10)/20*4095);
+				DaVal0 = (ushort)((da0 + 10)/20*4095);
 			}
 			if(double.TryParse(tbxDa1.Text, out double da1) && da1<= 10 & da1>= -10)
 			{
-				DaVal1 = (ushort)((Convert.ToDouble(tbxDa1.Text) + 10)/20*4095);
+				DaVal1 = (ushort)((da1 + 10)/20*4095);
 			}
 
 			P1202.Da(0, DaVal0);
