@@ -141,11 +141,11 @@ namespace MFun2
                 FirstPx.X = 0;
                 // Signed reading mapped to 0-100 pixels, positive upward: 0 gives y=50, 32767
                 // gives about 0, -32768 gives 100.
-                FirstPx.Y = Convert.ToSingle(((32768 - (Int16)wAd[0]) / 65536.0F) * 100);
+                FirstPx.Y = ((32768 - (Int16)wAd[0]) / 65536.0F) * 100;
                 for (ll = 1; ll <= 499; ll++)
                 {
                     SecondPx.X = ll;
-                    SecondPx.Y = Convert.ToSingle(((32768 - (Int16)wAd[ll]) / 65536.0F) * 100);
+                    SecondPx.Y = ((32768 - (Int16)wAd[ll]) / 65536.0F) * 100;
                     g.DrawLine(MyPen, FirstPx.X, FirstPx.Y, SecondPx.X, SecondPx.Y);       // Draw line
                     // Midline at y=50 marks a reading of zero.
                     g.DrawLine(Pens.DarkBlue, 0, 50, 500, 50);
