@@ -278,12 +278,12 @@ namespace MagicScan
 	    #endregion
 
         /// <summary>
-        /// Samples per channel. The 500-element buffers and the hard-coded 499 loop bounds must
+        /// Samples per channel, the length of both buffers. The hard-coded 499 loop bounds must
         /// change together with this value.
         /// </summary>
         private const ushort wData = 500;
-	    private ushort[] wV0 = new ushort[500];
-	    private ushort[] wV1 = new ushort[500];
+	    private ushort[] wV0 = new ushort[wData];
+	    private ushort[] wV1 = new ushort[wData];
 	    private ushort wInitialCode;
 	    private ushort wTotalBoard;
 	    private ushort ii;
@@ -425,7 +425,7 @@ namespace MagicScan
 
             // Horizontal pixels per sample. For example, 400 / 500 = 0.8, so sample 499 is drawn
             // at X = 399.2.
-            float fOffset = (float)pbGB.Width / ((float)500.0f);	//計算 X 軸座標比例值
+            float fOffset = (float)pbGB.Width / wData;	//計算 X 軸座標比例值
 		
 		    ushort i = 1;
 		    while (i<= 499)
@@ -486,7 +486,7 @@ namespace MagicScan
 		    tbxTotal.Text = System.Convert.ToString(wTotalBoard);
 		
 		    //設定要Active的board
-		    nudActive.Maximum = Convert.ToDecimal(wTotalBoard - 1.0);
+		    nudActive.Maximum = wTotalBoard - 1;
 		    nudActive.Minimum = 0;
 		    //新增掃描通道設定值
 		    for (short i = 0;i<= 31;i++)
