@@ -19,8 +19,8 @@ namespace Diag
 		private bool[] mpbof         = new bool[15];
 		private ArrayList mpbo       = new ArrayList();
 		private ArrayList mpbi       = new ArrayList();	
-		private float[] fBufferC0    = new float[100];
-		private float[] fBufferC1    = new float[100];
+		private float[] fBufferC0    = new float[wData];
+		private float[] fBufferC1    = new float[wData];
 		private const ushort wData	 = 100;
 		System.Resources.ResourceManager rm = 
 			new System.Resources.ResourceManager("ResourceClient.Images", System.Reflection.Assembly.GetExecutingAssembly());						
@@ -199,7 +199,7 @@ namespace Diag
 		{
 			PictureBox pb = (PictureBox)sender;
 			// The index is 1-based, matching the positions used in mpbo.
-			ushort index = Convert.ToUInt16(Convert.ToString(pb.Name).Remove(0,5)); // remove "pbout"
+			ushort index = Convert.ToUInt16(pb.Name.Remove(0,5)); // remove "pbout"
 			// Each output's on/off state lives only in which Image reference the box holds,
 			// compared by reference. Assigning any other Image object, even the same picture,
 			// would break the toggle and the bit scan below.
@@ -222,7 +222,7 @@ namespace Diag
 				}
 			}
 
-            lblOutput.Text = System.Convert.ToString((int)m_usValue,16).ToUpper();
+            lblOutput.Text = System.Convert.ToString(m_usValue,16).ToUpper();
             P1202.Do(m_usValue);
 		}
 
@@ -323,7 +323,7 @@ namespace Diag
 			// The delay sits between the channel switch and the reading; keep this order.
 			zz = (ushort)(zz + P1202.DelayUs(23));  
 			// Entry 0 feeds the textbox; the plot below reads entries 0 to 98 of this buffer.
-			zz = (ushort)(zz + P1202.AdsPolling(out fBufferC0[0], 100));
+			zz = (ushort)(zz + P1202.AdsPolling(out fBufferC0[0], wData));
 			if(zz != 0)
 			{
 				timer1.Enabled = false;
@@ -339,7 +339,7 @@ namespace Diag
 			usChannel = (ushort)cbxSelCh2.SelectedIndex;
 			zz = P1202.SetChannelConfig(usChannel, 0);   
 			zz = (ushort)(zz + P1202.DelayUs(23)); 
-			zz = (ushort)(zz + P1202.AdsPolling(out fBufferC1[0], 100));
+			zz = (ushort)(zz + P1202.AdsPolling(out fBufferC1[0], wData));
 			if(zz != 0)
 			{
 				timer1.Enabled = false;
