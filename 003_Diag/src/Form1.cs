@@ -211,19 +211,19 @@ namespace Diag
 			{
 				((PictureBox)mpbo[index]).Image = pbGray.Image;
 			}
-			ushort m_usValue = 0;
+			ushort wValue = 0;
 			for(ushort j=1;j<=16;j++)
 			{
 				if(((PictureBox)mpbo[j]).Image == pbRed.Image)
 				{
 					// Box j drives bit j-1, so pbout1 is bit 0 and pbout16 is bit 15. For example,
 					// boxes 1 and 16 red give 0x8001, shown as "8001".
-					m_usValue |= (ushort)(1<<(j-1));
+					wValue |= (ushort)(1<<(j-1));
 				}
 			}
 
-            lblOutput.Text = System.Convert.ToString(m_usValue,16).ToUpper();
-            P1202.Do(m_usValue);
+            lblOutput.Text = System.Convert.ToString(wValue,16).ToUpper();
+            P1202.Do(wValue);
 		}
 
 		private void btnActive_Click(object sender, System.EventArgs e)
@@ -273,13 +273,13 @@ namespace Diag
 			// ++++++++++++++++++++++++++++++++++++++++
 			// ++++++++++++++ Dio input +++++++++++++++
 			// ++++++++++++++++++++++++++++++++++++++++
-			ushort dwValue;
-			P1202.Di(out dwValue);
-			lblInput.Text = System.Convert.ToString  (dwValue,16).ToUpper();
+			ushort wValue;
+			P1202.Di(out wValue);
+			lblInput.Text = System.Convert.ToString  (wValue,16).ToUpper();
 			for(ushort i=1;i<=16;i++)
 			{
 				// Same mapping as the outputs: input bit i-1 lights pbin i.
-				if(System.Convert.ToBoolean(dwValue &(1<<(i-1))))
+				if(System.Convert.ToBoolean(wValue &(1<<(i-1))))
 				{
 					((PictureBox)mpbi[i]).Image = pbRed.Image;
 				}
@@ -315,20 +315,20 @@ namespace Diag
 			// ***  Get A/D Channel Input Voltage Value.   ***
 			// ***********************************************	
 			ushort usChannel;
-			ushort zz;
+			ushort ReturnCode;
 			usChannel = (ushort)cbxSelCh1.SelectedIndex;
-			// The return codes are summed, so zz is nonzero if any step failed. The code shown to
-			// the user is that sum, not a single call's code.
-			zz = P1202.SetChannelConfig(usChannel, 0);   
+			// The return codes are summed, so ReturnCode is nonzero if any step failed. The code
+			// shown to the user is that sum, not a single call's code.
+			ReturnCode = P1202.SetChannelConfig(usChannel, 0);   
 			// The delay sits between the channel switch and the reading; keep this order.
-			zz = (ushort)(zz + P1202.DelayUs(23));  
+			ReturnCode = (ushort)(ReturnCode + P1202.DelayUs(23));  
 			// Entry 0 feeds the textbox; the plot below reads entries 0 to 98 of this buffer.
-			zz = (ushort)(zz + P1202.AdsPolling(out fBufferC0[0], wData));
-			if(zz != 0)
+			ReturnCode = (ushort)(ReturnCode + P1202.AdsPolling(out fBufferC0[0], wData));
+			if(ReturnCode != 0)
 			{
 				timer1.Enabled = false;
 				btnActive.Text = "Active";
-				MessageBox.Show("The Return Error Code = " + Convert.ToString(zz));
+				MessageBox.Show("The Return Error Code = " + Convert.ToString(ReturnCode));
 				// Returning here stops the run, skipping the second channel and the plot.
 				return;
 			}
@@ -337,14 +337,14 @@ namespace Diag
 			tbxADC0.Text = fBufferC0[0].ToString("##,###0.000;(##,###0.000);0");
 				
 			usChannel = (ushort)cbxSelCh2.SelectedIndex;
-			zz = P1202.SetChannelConfig(usChannel, 0);   
-			zz = (ushort)(zz + P1202.DelayUs(23)); 
-			zz = (ushort)(zz + P1202.AdsPolling(out fBufferC1[0], wData));
-			if(zz != 0)
+			ReturnCode = P1202.SetChannelConfig(usChannel, 0);   
+			ReturnCode = (ushort)(ReturnCode + P1202.DelayUs(23)); 
+			ReturnCode = (ushort)(ReturnCode + P1202.AdsPolling(out fBufferC1[0], wData));
+			if(ReturnCode != 0)
 			{
 				timer1.Enabled = false;
 				btnActive.Text = "Active";
-				MessageBox.Show("The Return Error Code = " + Convert.ToString(zz));
+				MessageBox.Show("The Return Error Code = " + Convert.ToString(ReturnCode));
 				return;
 			}
 			tbxADC1.Text = fBufferC1[0].ToString("##,###0.000;(##,###0.000);0");
@@ -359,33 +359,33 @@ namespace Diag
 			fy2 = pbGB.Height/2f;
 			// 400/100 gives 4 px per sample.
 			float xr = (pbGB.Width)/100f;
-			// 100/10 gives 10 px per volt. With y = (5 - v)*zr, +5 V lands at the top, 0 V at 50
+			// 100/10 gives 10 px per volt. With y = (5 - v)*yr, +5 V lands at the top, 0 V at 50
 			// and -5 V at the bottom; values beyond ±5 V fall outside the box.
-			float zr = (pbGB.Height)/10f;
+			float yr = (pbGB.Height)/10f;
 			Graphics grf = pbGB.CreateGraphics();
 			grf.DrawLine(Pens.Black,fx1,fy2, fx1+pbGB.Width, fy2);
 			float fX0 = 0;		
-			float zx = 0;
-			float zy = 0;
-			float ax = 0;
+			float fX1 = 0;
+			float fY1 = 0;
+			float aX0 = 0;
 			float fY0;
-			fY0 = (5 - fBufferC0[0])*zr;
-            float aY0 = (5 - fBufferC1[0]) * zr;
+			fY0 = (5 - fBufferC0[0])*yr;
+            float aY0 = (5 - fBufferC1[0]) * yr;
 			// Each pass draws one segment per channel, from the previous sample to sample i, with
 			// red for the first channel and blue for the second.
 			for(int i = 1; i<99; i++)
 			{		
-				zx = i*xr;
-				zy = (5 - fBufferC0[i])*zr;	// Y axis magnify
-				float aSx, aSy;
-				aSx = i * xr;
-				aSy = (5 - fBufferC1[i]) * zr; 
-				grf.DrawLine(Pens.Red, fX0, fY0, zx, zy);
-				grf.DrawLine(Pens.Blue, ax, aY0, aSx, aSy);
-				fX0 = zx;
-				fY0 = zy;
-				ax = aSx;
-				aY0 = aSy;
+				fX1 = i*xr;
+				fY1 = (5 - fBufferC0[i])*yr;	// Y axis magnify
+				float aX1, aY1;
+				aX1 = i * xr;
+				aY1 = (5 - fBufferC1[i]) * yr; 
+				grf.DrawLine(Pens.Red, fX0, fY0, fX1, fY1);
+				grf.DrawLine(Pens.Blue, aX0, aY0, aX1, aY1);
+				fX0 = fX1;
+				fY0 = fY1;
+				aX0 = aX1;
+				aY0 = aY1;
 			}		
 			grf.Dispose();
 			Application.DoEvents();	
