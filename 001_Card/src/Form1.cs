@@ -141,8 +141,8 @@ namespace Card
                 MessageBox.Show("Invalid board number, Pls retry!!", "Error!!");
             }
 
-            uint a = P1202.ActiveBoard((ushort)nudActive.Value);
-            if (a != 0)
+            uint ReturnCode = P1202.ActiveBoard((ushort)nudActive.Value);
+            if (ReturnCode != 0)
             {
                 MessageBox.Show("Fail to active the board!!");
                 return;
@@ -175,10 +175,10 @@ namespace Card
             }
 
             //---- The function to active ------///
-            a = P1202.Card0_StartScan(2800, out wChannelStatus[0, 0], out wChannelConfig[0, 0], 100);
-            if (a != 0)
+            ReturnCode = P1202.Card0_StartScan(2800, out wChannelStatus[0, 0], out wChannelConfig[0, 0], 100);
+            if (ReturnCode != 0)
             {
-                MessageBox.Show("The Return Error Code = " + a);
+                MessageBox.Show("The Return Error Code = " + ReturnCode);
                 return;
             }
             for (ushort i = 0; i <= 299; i++)
@@ -189,8 +189,8 @@ namespace Card
 
             if (Convert.ToInt16(tbxTotal.Text) > 1)
             {
-                a = P1202.ActiveBoard((ushort)nudActive1.Value);
-                if (a != 0)
+                ReturnCode = P1202.ActiveBoard((ushort)nudActive1.Value);
+                if (ReturnCode != 0)
                 {
                     MessageBox.Show("Fail to active the board!!");
                     return;
@@ -204,10 +204,10 @@ namespace Card
                 wChannelStatus[1, cbxScanCH3.SelectedIndex] = 1;
 
                 //---- The function to active ------///
-                a = P1202.Card1_StartScan(2800, out wChannelStatus[1, 0], out wChannelConfig[1, 0], 100);
-                if (a != 0)
+                ReturnCode = P1202.Card1_StartScan(2800, out wChannelStatus[1, 0], out wChannelConfig[1, 0], 100);
+                if (ReturnCode != 0)
                 {
-                    MessageBox.Show("The Return Error Code = " + a);
+                    MessageBox.Show("The Return Error Code = " + ReturnCode);
                     return;
                 }
                 for (ushort i = 0; i <= 299; i++)
@@ -225,13 +225,13 @@ namespace Card
                 //////////////////
                 /// Card 0
                 /////////////////
-                a = P1202.Card0_ReadStatus(out wCard0Buf[0], out wCard0Buf1[0], out BufSize,
+                ReturnCode = P1202.Card0_ReadStatus(out wCard0Buf[0], out wCard0Buf1[0], out BufSize,
                                             out SamplingRate, out wStatus0);
                 // This lets button clicks be handled between reads. Exit or closing the window
                 // there disposes the form, which ends the loop.
                 Application.DoEvents();
                 if (IsDisposed) return;
-                if (a == 0)
+                if (ReturnCode == 0)
                 {
                     ShowWave();
                 }
@@ -251,11 +251,11 @@ namespace Card
                 ///////////////////
                 if (Convert.ToInt16(tbxTotal.Text) > 1)
                 {
-                    a = P1202.Card1_ReadStatus(out wCard1Buf[0], out wCard1Buf1[0], out BufSize,
+                    ReturnCode = P1202.Card1_ReadStatus(out wCard1Buf[0], out wCard1Buf1[0], out BufSize,
                                                 out SamplingRate, out wStatus1);
                     Application.DoEvents();
                     if (IsDisposed) return;
-                    if (a == 0)
+                    if (ReturnCode == 0)
                     {
                         ShowWave();
                     }
