@@ -130,7 +130,7 @@ Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim iValue As Int16
-        Dim ChanCount As Integer, i As Int16
+        Dim SampleIndex As Integer, i As Int16
         Dim pnY2 As System.Drawing.Pen
         Dim pnY1 As System.Drawing.Pen
         Dim px1 As System.Drawing.PointF
@@ -222,20 +222,20 @@ Public Class Form1
         fWidth = pbGB.Width / wData
 
         ' Starts at 1 because sample 0 is the start point set above.
-        For ChanCount = 1 To wData - 1
-            px2.X = ChanCount * fWidth
+        For SampleIndex = 1 To wData - 1
+            px2.X = SampleIndex * fWidth
             ' Maps -10..10 V to y 100..0 on the 100 px box. For example, 0 V gives y 50.
-            px2.Y = 100.0F - ((fBufferC0(ChanCount) + 10.0F) * 100.0F / 20.0F)
+            px2.Y = 100.0F - ((fBufferC0(SampleIndex) + 10.0F) * 100.0F / 20.0F)
             cy1.DrawLine(pnY2, px1.X, px1.Y, px2.X, px2.Y)
             ' This is the 0 V line. The 400 matches the plot box width.
             cy1.DrawLine(Pens.DarkBlue, 0, 50, 400, 50)
             px1 = px2
 
-            py2.X = ChanCount * fWidth
-            py2.Y = 100.0F - ((fBufferC1(ChanCount) + 10.0F) * 100.0F / 20.0F)
+            py2.X = SampleIndex * fWidth
+            py2.Y = 100.0F - ((fBufferC1(SampleIndex) + 10.0F) * 100.0F / 20.0F)
             cy1.DrawLine(pnY1, py1.X, py1.Y, py2.X, py2.Y)
             py1 = py2
-        Next ChanCount
+        Next SampleIndex
         cy1.Dispose()
         pnY1.Dispose()
         pnY2.Dispose()
