@@ -133,7 +133,7 @@ Public Class Form1
         Dim AI3(399) As Short
         Dim TMP1(399) As Short
 
-        Dim i2, j As Integer
+        Dim j As Integer
         Dim graphic1 As Graphics
 
         '-- 0~15: AD, 16 : DA
