@@ -57,7 +57,7 @@ Public Class Form1
 
             Dim GBGraphic As Graphics
             Dim i As Integer
-            Dim aryGBPen As Pen = New Pen(Color.Red)
+            Dim GBPen As Pen = New Pen(Color.Red)
             GBGraphic = pbGB.CreateGraphics()
             Dim ptLast, ptCurrent As New PointF
 
@@ -74,13 +74,13 @@ Public Class Form1
                 ' box.
                 ptCurrent.X = i * 4
                 ptCurrent.Y = (100 - ((fBuf(i) + 5.0F) * 100.0F) / 10.0F)
-                GBGraphic.DrawLine(aryGBPen, ptLast.X, ptLast.Y, ptCurrent.X, ptCurrent.Y)
+                GBGraphic.DrawLine(GBPen, ptLast.X, ptLast.Y, ptCurrent.X, ptCurrent.Y)
                 GBGraphic.DrawLine(Pens.DarkBlue, 0, 50, 400, 50)
                 lbxData.Items.Add(Format(fBuf(i), "#0.000"))
                 ptLast = ptCurrent
             Next i
             GBGraphic.Dispose()
-            aryGBPen.Dispose()
+            GBPen.Dispose()
 
             ' Lets a second click on btnActive run and set the caption back to "Active", which
             ' ends this loop; without it the form freezes.
